@@ -1,0 +1,7 @@
+''' <summary>
+''' Other part defines the controls; both parts must keep this name.
+''' </summary>
+Public Class UpdatePlumbing
+
+
+End Class
