@@ -47,11 +47,11 @@ Public Class ItemPickCategories
         Dim CatChangeForm As New CategoryChange
 
         CatChangeForm.Activate()
-        CatChangeForm.Show()
+        rs = CatChangeForm.ShowDialog()
 
         If rs = DialogResult.OK Then
             ElectricityDiscount.Text = iCatChange & "%"
-            cDiscountDetails.iPlumbingDiscount = iCatChange
+            cDiscountDetails.iCarpenteryDiscount = iCatChange
         End If
 
 
