@@ -4,20 +4,24 @@ Public Class mainPage
         Dim CategoriesForm As New ItemPickCategories
         CategoriesForm.Activate()
         CategoriesForm.ShowDialog()
-        If bOK Then
-            LightingDiscount.Text = glbls.cDiscountDetails.iLightingDiscount & "%"
-            ElectricityDiscount.Text = glbls.cDiscountDetails.iCarpenteryDiscount & "%"
-            PlumbingDiscount.Text = glbls.cDiscountDetails.iPlumbingDiscount & "%"
-            LightingItems.Text = glbls.cOrderDetails.iLightItemCount
-            LightingSum.Text = glbls.cOrderDetails.iLightSumBefore
-            PlumbingItems.Text = glbls.cOrderDetails.iPlumbingItemCount
-            PlumbingSum.Text = glbls.cOrderDetails.iPlumbingBefore
-            electricityitems.Text = glbls.cOrderDetails.iCapenterItemCount
-            ElectricitySum.Text = glbls.cOrderDetails.iCarpenterBefore
-            ' This runs after the labels above are filled because it rereads them.
-            UpdateDepartments()
-            glbls.cOrderDetails.SetGeneral(txtRegSum.Text, txtRegAmount.Text)
-        End If
+        If bOK Then ShowDepartments()
+    End Sub
+    ''' <summary>
+    ''' Shows in each department's row what the Departments window or an item window handed back.
+    ''' </summary>
+    Private Sub ShowDepartments()
+        LightingDiscount.Text = glbls.cDiscountDetails.iLightingDiscount & "%"
+        ElectricityDiscount.Text = glbls.cDiscountDetails.iCarpenteryDiscount & "%"
+        PlumbingDiscount.Text = glbls.cDiscountDetails.iPlumbingDiscount & "%"
+        LightingItems.Text = glbls.cOrderDetails.iLightItemCount
+        LightingSum.Text = glbls.cOrderDetails.iLightSumBefore
+        PlumbingItems.Text = glbls.cOrderDetails.iPlumbingItemCount
+        PlumbingSum.Text = glbls.cOrderDetails.iPlumbingBefore
+        electricityitems.Text = glbls.cOrderDetails.iCapenterItemCount
+        ElectricitySum.Text = glbls.cOrderDetails.iCarpenterBefore
+        ' This runs after the labels above are filled because it rereads them.
+        UpdateDepartments()
+        glbls.cOrderDetails.SetGeneral(txtRegSum.Text, txtRegAmount.Text)
     End Sub
     Private Sub SetItemNumber_Click(sender As Object, e As EventArgs) Handles SetItemNumber.Click
         Dim ItemNumberForm As New SetDiscounts
@@ -45,20 +49,29 @@ Public Class mainPage
         End If
     End Sub
     Private Sub ByDepartmentToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ByDepartmentToolStripMenuItem.Click
-        Dim CategoriesForm As New ItemPickCategories
-        CategoriesForm.Activate()
-        CategoriesForm.Show()
+        SetCategories_Click(sender, e)
     End Sub
     Private Sub ByItemNumberToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ByItemNumberToolStripMenuItem.Click
-        Dim frmSetDiscount As New SetDiscounts
-        frmSetDiscount.Activate()
-        frmSetDiscount.Show()
+        SetItemNumber_Click(sender, e)
     End Sub
     Private Sub SpecialSaleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SpecialSaleToolStripMenuItem.Click
-        Dim frmSale As New SetSale
-        frmSale.Activate()
-        frmSale.ShowDialog()
+        SetSpecial_Click(sender, e)
 
+    End Sub
+    Private Sub LightingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LightingToolStripMenuItem.Click
+        ShowItems(New LightningItems)
+    End Sub
+    Private Sub PlumbingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlumbingToolStripMenuItem.Click
+        ShowItems(New PlumbingItems)
+    End Sub
+    Private Sub CarpernteryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CarpernteryToolStripMenuItem.Click
+        ShowItems(New CarpentaryItems)
+    End Sub
+    Private Sub ShowItems(frmItems As Form)
+        ' Only the item window's OK sets bOK, and with it hands over the department's count and sum.
+        bOK = False
+        frmItems.ShowDialog()
+        If bOK Then ShowDepartments()
     End Sub
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         Dim frmAbout As New AboutBox1
