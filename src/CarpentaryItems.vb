@@ -7,6 +7,20 @@ Public Class CarpentaryItems
     Private iSum As Integer
     Private iAmount As Integer
 
+    Private Sub CarpentaryItems_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        ShowPromotedItems(Me, sCarpenteryNames, sCarpenteryPrices)
+
+    End Sub
+
+    Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
+
+        Dim UpdateForm As New CarpenteryUpdate
+
+        If UpdateForm.ShowDialog() = DialogResult.OK Then ShowPromotedItems(Me, sCarpenteryNames, sCarpenteryPrices)
+
+    End Sub
+
     Private Sub txtItem1_TextChanged(sender As Object, e As EventArgs) Handles txtItem1.TextChanged
 
         lTotel1.Text = CalcTotal(txtItem1.Text, lItem1.Text)

@@ -3,4 +3,7 @@
 ''' </summary>
 Public Class CarpenteryUpdate
 
+    Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
+        If SavePromotedItems(Me, sCarpenteryNames, sCarpenteryPrices) Then DialogResult = DialogResult.OK
+    End Sub
 End Class

@@ -7,6 +7,13 @@ Public Class LightningItems
     Private Sub LightningItems_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Sets OK flag off
         bOK = False
+        ShowPromotedItems(Me, sLightingNames, sLightingPrices)
+    End Sub
+
+    'changes the items' names and prices
+    Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
+        Dim UpdateForm As New UpdateLightning
+        If UpdateForm.ShowDialog() = DialogResult.OK Then ShowPromotedItems(Me, sLightingNames, sLightingPrices)
     End Sub
 
     'updates total of the item

@@ -1,6 +1,13 @@
 Public Class PlumbingItems
     Dim iSum As Integer
     Dim iAmount As Integer
+    Private Sub PlumbingItems_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ShowPromotedItems(Me, sPlumbingNames, sPlumbingPrices)
+    End Sub
+    Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click
+        Dim UpdateForm As New UpdatePlumbing
+        If UpdateForm.ShowDialog() = DialogResult.OK Then ShowPromotedItems(Me, sPlumbingNames, sPlumbingPrices)
+    End Sub
     Private Sub txtItem1_TextChanged(sender As Object, e As EventArgs) Handles txtItem1.TextChanged
         ' Each box updates only its own line total; the overall sum waits for Calculate or OK.
         lTotel1.Text = CalcTotal(txtItem1.Text, lItem1.Text)

@@ -3,5 +3,8 @@
 ''' </summary>
 Public Class UpdatePlumbing
 
+    Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
+        If SavePromotedItems(Me, sPlumbingNames, sPlumbingPrices) Then DialogResult = DialogResult.OK
+    End Sub
 
 End Class

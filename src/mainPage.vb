@@ -73,6 +73,18 @@ Public Class mainPage
         frmItems.ShowDialog()
         If bOK Then ShowDepartments()
     End Sub
+    Private Sub UpdateLightingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateLightingToolStripMenuItem.Click
+        Dim frmUpdate As New UpdateLightning
+        frmUpdate.ShowDialog()
+    End Sub
+    Private Sub UpdateCarpenteryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UpdateCarpenteryToolStripMenuItem.Click
+        Dim frmUpdate As New CarpenteryUpdate
+        frmUpdate.ShowDialog()
+    End Sub
+    Private Sub UpdatePlumbingToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles UpdatePlumbingToolStripMenuItem1.Click
+        Dim frmUpdate As New UpdatePlumbing
+        frmUpdate.ShowDialog()
+    End Sub
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         Dim frmAbout As New AboutBox1
         frmAbout.Activate()

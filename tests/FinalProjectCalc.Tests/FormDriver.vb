@@ -39,6 +39,9 @@ Module FormDriver
     Function NewMainPage() As mainPage
         cDiscountDetails = New DiscountDetails
         cOrderDetails = New OrderDetails
+        For Each sRows As String() In {sLightingNames, sLightingPrices, sCarpenteryNames, sCarpenteryPrices, sPlumbingNames, sPlumbingPrices}
+            Array.Clear(sRows, 0, sRows.Length)
+        Next
         iMessagesClosed = 0
         Dim frmMain As New mainPage
         frmMain.Show()
