@@ -19,7 +19,7 @@ Public Class DialogTests
                     frmDepartments.ElectricityChange.PerformClick()
                     frmDepartments.Back.PerformClick()
                 End Sub)
-            frmMain.SetCategories.PerformClick()
+            frmMain.ByDepartmentToolStripMenuItem.PerformClick()
             Assert.Equal("15%", sShown)
             Assert.Equal({"15%", "85.85", "25%", "150", "30%", "210"},
                          {frmMain.LightingDiscount.Text, frmMain.LightingTotal.Text, frmMain.ElectricityDiscount.Text, frmMain.ElectricityTotal.Text, frmMain.PlumbingDiscount.Text, frmMain.PlumbingTotal.Text})
@@ -57,7 +57,7 @@ Public Class DialogTests
                                            dlg.txtMembership.Text = "20"
                                            dlg.btnOK.PerformClick()
                                        End Sub)
-            frmMain.SetItemNumber.PerformClick()
+            frmMain.ByItemNumberToolStripMenuItem.PerformClick()
             Assert.Equal({"8% discount for over 3 Items", "12% discount for over 10 Items", "20% discount for memberships card holders"},
                          {frmMain.NumberOfItemsOne.Text, frmMain.NumberOfItemsDiscountTwo.Text, frmMain.Memebership.Text})
             ' 1101 less 140.1 by department is 960.9; 12% of it for 17 items, then 20% for a member.
@@ -102,7 +102,7 @@ Public Class DialogTests
                                       dlg.chkSpecial.Checked = False
                                       dlg.btnOK.PerformClick()
                                   End Sub)
-            frmMain.SetSpecial.PerformClick()
+            frmMain.SpecialSaleToolStripMenuItem.PerformClick()
             Assert.Equal("no", frmMain.SpecialDiscount.Text)
             frmMain.btnCalc.PerformClick()
             Assert.Equal({"Sum: 1101", "Discount: 236.19", "Total: 864.81", ""}, {frmMain.sum.Text, frmMain.discount.Text, frmMain.SumAfterDiscount.Text, frmMain.lSumSpecial.Text})
