@@ -89,18 +89,15 @@ Public Class CarpentaryItems
     Private Function CalcTotal(sAmount As String, sPrice As String) As Integer
 
         Dim iResult As Integer
-        ' This local hides the field of the same name. The field is set only by CalcAmount.
-        Dim iAmount As Integer
+        Dim iQuantity As Integer
 
         If IsNumeric(sAmount) Then
-            iAmount = sAmount
+            iQuantity = sAmount
         Else
-            iAmount = 0
+            iQuantity = 0
         End If
 
-        Dim iPrice = sPrice
-
-        iResult = iAmount * iPrice
+        iResult = iQuantity * sPrice
 
         Return iResult
     End Function

@@ -65,19 +65,15 @@ Public Class LightningItems
     'price by amount
     Private Function CalcTotal(sAmount As String, sPrice As String) As Integer
         Dim iRes As Integer
-        Dim iAmounet As Integer
-        Dim dPrice As Double
+        Dim iQuantity As Integer
 
         ' Empty or non-numeric quantities count as 0. A decimal like "2.5" passes IsNumeric and
         ' rounds to the nearest even Integer, 2.
-        If IsNumeric(sAmount) Then iAmounet = sAmount Else iAmounet = 0
+        If IsNumeric(sAmount) Then iQuantity = sAmount Else iQuantity = 0
 
-        ' Price text is set only in the designer labels, so this conversion sees whole numbers.
-        dPrice = sPrice
-
-        ' Integer times Double gives a Double, which is rounded back to Integer on assignment.
-        ' Prices are whole, so 3 * 520 = 1560 exactly.
-        iRes = iAmounet * dPrice
+        ' The price text is taken as a Double, and the product is rounded back to Integer on
+        ' assignment. Whole prices give exact products, so 3 * 520 = 1560.
+        iRes = iQuantity * sPrice
 
         CalcTotal = iRes
     End Function

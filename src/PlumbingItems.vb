@@ -52,10 +52,9 @@ Public Class PlumbingItems
         ' so "2.5" becomes 2.
         Dim iQuantity As Integer = sAmount
         Dim iCalc As Integer
-        Dim sConvert As String = sPrice
         ' Example: quantity 3 at price "75" gives 225. A product beyond the Integer range throws
         ' an OverflowException.
-        iCalc = iQuantity * sConvert
+        iCalc = iQuantity * sPrice
         Return iCalc
     End Function
     '*************************************************************
